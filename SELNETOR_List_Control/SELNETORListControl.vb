@@ -145,25 +145,13 @@ Public Class SELNETORListControl
 
     End Sub
 
-    Private Sub tsmiOpenReplace_Click(sender As Object, e As EventArgs) Handles tsmiOpenReplace.Click
+    Private Sub tsmiOpen_Click(sender As Object, e As EventArgs) Handles tsmiOpenReplace.Click, tsmiOpenAdd.Click
 
         ofdList.InitialDirectory = strInitialDirectory
 
         If ofdList.ShowDialog() = DialogResult.OK Then
 
-            OpenFile(ofdList.FileName, True)
-
-        End If
-
-    End Sub
-
-    Private Sub tsmiOpenAdd_Click(sender As Object, e As EventArgs) Handles tsmiOpenAdd.Click
-
-        ofdList.InitialDirectory = strInitialDirectory
-
-        If ofdList.ShowDialog() = DialogResult.OK Then
-
-            OpenFile(ofdList.FileName, False)
+            OpenFile(ofdList.FileName, sender Is tsmiOpenReplace)
 
         End If
 
