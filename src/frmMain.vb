@@ -115,7 +115,7 @@ Public Class frmMain
     Private Sub btnImport_Click(sender As Object, e As EventArgs) Handles btnImport.Click
 
         ' This passes for empty text, so an empty box still calls ImportData.
-        If txtImport.Text Is Nothing = False Then
+        If txtImport.Text IsNot Nothing Then
 
             ' Split keeps empty and untrimmed pieces, so "a,,b" imports "a", "", "b", and " c"
             ' keeps its leading space. Empty text gives one empty entry.
